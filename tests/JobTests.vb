@@ -66,10 +66,11 @@ Public Class RegTests
             window.Show()
             window.key.Text = wrongKey
             Dim shown As String = Nothing
+            Dim openBefore As Form() = System.Windows.Forms.Application.OpenForms.Cast(Of Form)().ToArray()
             Dim closer As New Timer With {.Interval = 300}
             AddHandler closer.Tick, Sub()
                                         For Each box As Form In System.Windows.Forms.Application.OpenForms
-                                            If box IsNot window Then
+                                            If Array.IndexOf(openBefore, box) < 0 Then
                                                 shown = box.Text
                                                 box.Close()
                                                 Exit For
