@@ -50,10 +50,10 @@ Partial Class mainfrm
         Me.SystemPropertiesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.UserAccountManagementToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.WindowsFirewallToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SoundPropertiesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ShowToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ExitToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NotifyIcon1 = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.cm.SuspendLayout()
         Me.SuspendLayout()
@@ -62,7 +62,7 @@ Partial Class mainfrm
         '
         Me.cm.BackgroundImage = CType(resources.GetObject("cm.BackgroundImage"), System.Drawing.Image)
         Me.cm.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cm.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenControlPanelToolStripMenuItem, Me.AccToolStripMenuItem, Me.AddRemoveProgramsToolStripMenuItem, Me.AddHardwareWizardToolStripMenuItem, Me.AutomaticUpdatesToolStripMenuItem, Me.DateAndTimePropertiesToolStripMenuItem, Me.DirectXControlPanelToolStripMenuItem, Me.DisplayPropertiesToolStripMenuItem, Me.FindfastToolStripMenuItem, Me.GameControllersToolStripMenuItem, Me.InternetPropertiesToolStripMenuItem, Me.JavaControlPanelIfInstalledToolStripMenuItem, Me.MousePropertiesToolStripMenuItem, Me.NetworkConnectionsToolStripMenuItem, Me.NetworkSetupWizardToolStripMenuItem, Me.NviewDesktopManagerIfInstalledToolStripMenuItem, Me.ODBCDataSourceAdministratorToolStripMenuItem, Me.OpensAC3FilterIfInstalledToolStripMenuItem, Me.PasswordPropertiesToolStripMenuItem, Me.PhoneAndModemOptionsToolStripMenuItem, Me.PowerConfigurationToolStripMenuItem, Me.QuicktimeIfInstalledToolStripMenuItem, Me.RegionalSettingsToolStripMenuItem, Me.ScannersAndCamerasToolStripMenuItem, Me.SecurityCenterToolStripMenuItem, Me.SystemPropertiesToolStripMenuItem, Me.UserAccountManagementToolStripMenuItem, Me.WindowsFirewallToolStripMenuItem, Me.ExitToolStripMenuItem, Me.ShowToolStripMenuItem, Me.ToolStripMenuItem1, Me.ExitToolStripMenuItem1})
+        Me.cm.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenControlPanelToolStripMenuItem, Me.AccToolStripMenuItem, Me.AddRemoveProgramsToolStripMenuItem, Me.AddHardwareWizardToolStripMenuItem, Me.AutomaticUpdatesToolStripMenuItem, Me.DateAndTimePropertiesToolStripMenuItem, Me.DirectXControlPanelToolStripMenuItem, Me.DisplayPropertiesToolStripMenuItem, Me.FindfastToolStripMenuItem, Me.GameControllersToolStripMenuItem, Me.InternetPropertiesToolStripMenuItem, Me.JavaControlPanelIfInstalledToolStripMenuItem, Me.MousePropertiesToolStripMenuItem, Me.NetworkConnectionsToolStripMenuItem, Me.NetworkSetupWizardToolStripMenuItem, Me.NviewDesktopManagerIfInstalledToolStripMenuItem, Me.ODBCDataSourceAdministratorToolStripMenuItem, Me.OpensAC3FilterIfInstalledToolStripMenuItem, Me.PasswordPropertiesToolStripMenuItem, Me.PhoneAndModemOptionsToolStripMenuItem, Me.PowerConfigurationToolStripMenuItem, Me.QuicktimeIfInstalledToolStripMenuItem, Me.RegionalSettingsToolStripMenuItem, Me.ScannersAndCamerasToolStripMenuItem, Me.SecurityCenterToolStripMenuItem, Me.SystemPropertiesToolStripMenuItem, Me.UserAccountManagementToolStripMenuItem, Me.WindowsFirewallToolStripMenuItem, Me.SoundPropertiesToolStripMenuItem, Me.ShowToolStripMenuItem, Me.SettingsToolStripMenuItem, Me.ExitToolStripMenuItem})
         Me.cm.Name = "ContextMenuStrip1"
         Me.cm.Size = New System.Drawing.Size(271, 730)
         '
@@ -290,13 +290,13 @@ Partial Class mainfrm
         Me.WindowsFirewallToolStripMenuItem.Text = "Windows Firewall"
         Me.WindowsFirewallToolStripMenuItem.ToolTipText = "Windows Firewall "
         '
-        'ExitToolStripMenuItem
+        'SoundPropertiesToolStripMenuItem
         '
-        Me.ExitToolStripMenuItem.Image = CType(resources.GetObject("ExitToolStripMenuItem.Image"), System.Drawing.Image)
-        Me.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem"
-        Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(270, 22)
-        Me.ExitToolStripMenuItem.Text = "Sound Properties"
-        Me.ExitToolStripMenuItem.ToolTipText = "Sound Properties"
+        Me.SoundPropertiesToolStripMenuItem.Image = CType(resources.GetObject("SoundPropertiesToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.SoundPropertiesToolStripMenuItem.Name = "SoundPropertiesToolStripMenuItem"
+        Me.SoundPropertiesToolStripMenuItem.Size = New System.Drawing.Size(270, 22)
+        Me.SoundPropertiesToolStripMenuItem.Text = "Sound Properties"
+        Me.SoundPropertiesToolStripMenuItem.ToolTipText = "Sound Properties"
         '
         'ShowToolStripMenuItem
         '
@@ -305,19 +305,19 @@ Partial Class mainfrm
         Me.ShowToolStripMenuItem.Text = "Show in Sidebar!"
         Me.ShowToolStripMenuItem.ToolTipText = "Show in Sidebar"
         '
-        'ToolStripMenuItem1
+        'SettingsToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(270, 22)
-        Me.ToolStripMenuItem1.Text = "Settings..."
-        Me.ToolStripMenuItem1.ToolTipText = "Settings"
+        Me.SettingsToolStripMenuItem.Name = "SettingsToolStripMenuItem"
+        Me.SettingsToolStripMenuItem.Size = New System.Drawing.Size(270, 22)
+        Me.SettingsToolStripMenuItem.Text = "Settings..."
+        Me.SettingsToolStripMenuItem.ToolTipText = "Settings"
         '
-        'ExitToolStripMenuItem1
+        'ExitToolStripMenuItem
         '
-        Me.ExitToolStripMenuItem1.Name = "ExitToolStripMenuItem1"
-        Me.ExitToolStripMenuItem1.Size = New System.Drawing.Size(270, 22)
-        Me.ExitToolStripMenuItem1.Text = "Exit"
-        Me.ExitToolStripMenuItem1.ToolTipText = "Exit the Windows Control"
+        Me.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem"
+        Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(270, 22)
+        Me.ExitToolStripMenuItem.Text = "Exit"
+        Me.ExitToolStripMenuItem.ToolTipText = "Exit the Windows Control"
         '
         'NotifyIcon1
         '
@@ -376,9 +376,9 @@ Partial Class mainfrm
     Friend WithEvents SystemPropertiesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UserAccountManagementToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WindowsFirewallToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SoundPropertiesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ShowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ExitToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

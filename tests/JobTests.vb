@@ -111,7 +111,7 @@ Public Class MenuTests
     <Fact>
     Public Sub EachAppletItemRunsItsOwnCpl()
         Dim main As Windows_Control.mainfrm = Forms.mainfrm
-        Dim notApplets As ToolStripItem() = {main.OpenControlPanelToolStripMenuItem, main.ShowToolStripMenuItem, main.ToolStripMenuItem1, main.ExitToolStripMenuItem1}
+        Dim notApplets As ToolStripItem() = {main.OpenControlPanelToolStripMenuItem, main.ShowToolStripMenuItem, main.SettingsToolStripMenuItem, main.ExitToolStripMenuItem}
         Dim cplByItem As New Dictionary(Of String, String)
         For Each item As ToolStripItem In main.cm.Items
             If Array.IndexOf(notApplets, item) < 0 Then
@@ -147,7 +147,7 @@ Public Class MenuTests
     <Fact>
     Public Sub SettingsTicksShowAndHideItems()
         Dim main As Windows_Control.mainfrm = Forms.mainfrm
-        main.ToolStripMenuItem1.PerformClick()
+        main.SettingsToolStripMenuItem.PerformClick()
         Dim window As Windows_Control.settings = Forms.settings
         Assert.True(window.Visible)
         Assert.Equal(main.cm.Items.Count, window.CheckedListBox1.Items.Count)
